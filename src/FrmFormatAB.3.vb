@@ -1,0 +1,4 @@
+Partial Public Class FrmFormatAB
+    Inherits System.Windows.Forms.Form
+
+End Class
