@@ -6,6 +6,99 @@ Partial Public Class FrmFormatAB
 
 #End Region
 
+    Private Sub FrmFormatAB_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        LoadData("Basic")
+        IsInInit = False
+    End Sub
+
+    ''' <summary>
+    ''' Shows FormatABG on a page: "Basic" fills the Header Registers and SFunc boxes, the reverse
+    ''' of SaveGuiToBuf; "Matrix0" to "Matrix3" the keys of that matrix tab; "MacroKeys" the keys
+    ''' of all six MacroFuncKey tabs. A page loads once, until its _IsLoaded flag is cleared.
+    ''' </summary>
+    Private Sub LoadData(ByVal page As String)
+        Select Case page
+            Case "Basic"
+                If BasicPages_IsLoaded Then Exit Sub
+                hexFormatID.Value = FormatABG.Header.FormatID
+                LoadHexBoxes("hexReserved0", FormatABG.Header.Reserved0)
+                LoadHexBoxes("hexMfrData", FormatABG.Header.MfrData)
+                LoadHexBoxes("hexReserved1", FormatABG.Header.Reserved1)
+                hexDebounceDownTime.Value = FormatABG.Header.DebounceDownTime
+                hexDebounceUpTime.Value = FormatABG.Header.DebounceUpTime
+                LoadHexBoxes("hexReserved2", FormatABG.Header.Reserved2)
+
+                With FormatABG.SFuncControl
+                    cboLFnMode.SelectedIndex = .LFnMode
+                    cboRFnMode.SelectedIndex = .RFnMode
+                    hexGPOPowerOnState.Value = .GPOPowerOnState
+                    hexGPOConfig0.Value = .GPOConfig0
+                    hexGPOConfig1.Value = .GPOConfig1
+                    hexSCOStateNum.Value = .SCOStateNum
+                    hexSCOPowerOnState.Value = .SCOPowerOnState
+                    LoadHexBoxes("hexSCOStateTable", .SCOStateTable, "00")
+                    hexSCOGPOMask.Value = .SCOGPOMask
+                    hexPWMPeriod.Value = .PWMPeriod
+                    hexPWMLevelNum.Value = .PWMLevelNum
+                    ' The check box owns bit 7, as in SaveGuiToBuf.
+                    hexPWMPowerOnLevel.Value = .PWMPowerOnLevel And &H7F
+                    chkPWMAutoKeyOn.Checked = (.PWMPowerOnLevel And &H80) <> 0
+                    LoadHexBoxes("hexPWMLevelTable", .PWMLevelTable, "00")
+                    hexPWMAutoOffTime.Value = .PWMAutoOffTime
+                    hexLEDInverted.Value = .LEDInverted
+                    LoadHexBoxes("hexSFuncReserved0", .Reserved0)
+                    hexSuspendControl.Value = .SuspendControl
+                    hexEmergencyLEDAutoOffTime.Value = .EmergencyLEDAutoOffTime
+                    LoadHexBoxes("hexSFuncReserved1", .Reserved1)
+                End With
+                BasicPages_IsLoaded = True
+            Case "Matrix0"
+                If Matrix0Page_IsLoaded Then Exit Sub
+                For Each key As UCFABMatrix0Key In tpgMatrix0.Controls.OfType(Of UCFABMatrix0Key)()
+                    key.LoadData()
+                Next
+                Matrix0Page_IsLoaded = True
+            Case "Matrix1"
+                If Matrix1Page_IsLoaded Then Exit Sub
+                For Each key As UCFABMatrix1Key In tpgMatrix1.Controls.OfType(Of UCFABMatrix1Key)()
+                    key.LoadData()
+                Next
+                Matrix1Page_IsLoaded = True
+            Case "Matrix2"
+                If Matrix2Page_IsLoaded Then Exit Sub
+                For Each key As UCFABMatrix2Key In tpgMatrix2.Controls.OfType(Of UCFABMatrix2Key)()
+                    key.LoadData()
+                Next
+                Matrix2Page_IsLoaded = True
+            Case "Matrix3"
+                If Matrix3Page_IsLoaded Then Exit Sub
+                For Each key As UCFABMatrix3Key In tpgMatrix3.Controls.OfType(Of UCFABMatrix3Key)()
+                    key.LoadData()
+                Next
+                Matrix3Page_IsLoaded = True
+            Case "MacroKeys"
+                If MacroKeysPage_IsLoaded Then Exit Sub
+                For Each tpg As TabPage In {tpgMacroKeys0, tpgMacroKeys1, tpgMacroKeys2, tpgMacroKeys3, tpgMacroKeys4, tpgMacroKeys5}
+                    For Each key As UCFABMacroKey In tpg.Controls.OfType(Of UCFABMacroKey)()
+                        key.LoadData()
+                    Next
+                Next
+                MacroKeysPage_IsLoaded = True
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Fills the boxes named prefix plus index, the index written with digits ("00" pads to two),
+    ''' from values.
+    ''' </summary>
+    Private Sub LoadHexBoxes(ByVal prefix As String, ByVal values() As Byte, Optional ByVal digits As String = "0")
+        Dim i As Integer
+
+        For i = 0 To values.Length - 1
+            CType(tabFAB.Controls.Find(prefix & i.ToString(digits), True)(0), UCHexTextBox).Value = values(i)
+        Next
+    End Sub
+
     ''' <summary>
     ''' These controls are declared WithEvents. Assigning a different instance to such a field moves
     ''' any Handles-clause handlers from the old control to the new one, and assigning Nothing
