@@ -152,17 +152,12 @@ Partial Public Class FrmFormatAB
             ' page is then loaded again when shown, not just the current one.
             If FormatABG.IsSKKeyModified Then
                 FormatABG.GenerateSKKeyName()
-                BasicPages_IsLoaded = False
-                Matrix0Page_IsLoaded = False
-                Matrix1Page_IsLoaded = False
-                Matrix2Page_IsLoaded = False
-                Matrix3Page_IsLoaded = False
-                MacroKeysPage_IsLoaded = False
+                MarkPagesUnloaded()
             End If
 
-            ' Tab positions are tied to page names here: 0 and 1 both load Basic, and 6 and 7 both
-            ' load MacroKeys. Reordering or adding tabs needs this table changed to match. Any
-            ' index above 7 loads nothing.
+            ' Tab positions are tied to page names here: 0 and 1 both load Basic, and 6 to 11 (the
+            ' six MacroFuncKey tabs) all load MacroKeys. Reordering or adding tabs needs this table
+            ' changed to match.
             Select Case tabFAB.SelectedIndex()
                 Case 0
                     LoadData("Basic")
@@ -178,7 +173,7 @@ Partial Public Class FrmFormatAB
                     LoadData("Matrix3")
                 Case 6
                     LoadData("MacroKeys")
-                Case 7
+                Case 7 To 11
                     LoadData("MacroKeys")
             End Select
         End If

@@ -99,6 +99,59 @@ Partial Public Class FrmFormatAB
         Next
     End Sub
 
+    Private Sub MarkPagesUnloaded()
+        BasicPages_IsLoaded = False
+        Matrix0Page_IsLoaded = False
+        Matrix1Page_IsLoaded = False
+        Matrix2Page_IsLoaded = False
+        Matrix3Page_IsLoaded = False
+        MacroKeysPage_IsLoaded = False
+    End Sub
+
+    Private Sub mnuNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuNew.Click
+        FormatABG = New CFormatAB
+        FileName = ""
+        MarkPagesUnloaded()
+        tabFAB_SelectedIndexChanged(tabFAB, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' A file of the wrong length is refused with a message, and the buffer stays as it was.
+    ''' </summary>
+    Private Sub mnuOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOpen.Click
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        If Not FormatABG.ReadFile(OpenFileDialog1.FileName) Then
+            MessageBox.Show(OpenFileDialog1.FileName & " is not a Format AB file: it must be " & _
+                CFormatAB.FileSize & " bytes long.", "Open", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+        FileName = OpenFileDialog1.FileName
+        MarkPagesUnloaded()
+        tabFAB_SelectedIndexChanged(tabFAB, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' With no file name yet, Save asks for one as Save As does.
+    ''' </summary>
+    Private Sub mnuSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSave.Click
+        If FileName = "" Then
+            mnuSaveAs_Click(sender, e)
+        Else
+            SaveGuiToBuf()
+            FormatABG.WriteFile(FileName)
+        End If
+    End Sub
+
+    Private Sub mnuSaveAs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSaveAs.Click
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        FileName = SaveFileDialog1.FileName
+        mnuSave_Click(sender, e)
+    End Sub
+
+    Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
+        Me.Close()
+    End Sub
+
     ''' <summary>
     ''' These controls are declared WithEvents. Assigning a different instance to such a field moves
     ''' any Handles-clause handlers from the old control to the new one, and assigning Nothing
