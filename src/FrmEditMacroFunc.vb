@@ -11,6 +11,8 @@ Public Class FrmEditMacroFunc
         ' was. The entry is a reference type (it is tested with Is Nothing), so the caller sees
         ' these changes without any copy step.
         If DialogResult = Windows.Forms.DialogResult.OK Then
+            ' The key names are built again from the entry at the next tab change.
+            Common.FormatABG.IsSKKeyModified = True
             ' A macro key reuses the five code bytes to hold five key indexes. Each stored byte is
             ' the combo's SelectedIndex, which matches the SKKeyName slot only because Load adds
             ' an item for every slot.
@@ -51,8 +53,9 @@ Public Class FrmEditMacroFunc
                 ScanCodeEntry.Flag = 0
                 ' If no page radio is checked, USBCode1 stays 0.
                 ScanCodeEntry.USBCode1 = 0
+                ' The Set3 E0 mark is bit &H40; bits 6-7 at 11 keep the entry a normal key.
                 If chkPS2Set3E0.Checked Then
-                    ScanCodeEntry.Flag = ScanCodeEntry.Flag Or &H40
+                    ScanCodeEntry.Flag = ScanCodeEntry.Flag Or &HC0
                 End If
                 If chkPS2Set12E0.Checked Then
                     ScanCodeEntry.Flag = ScanCodeEntry.Flag Or &H8

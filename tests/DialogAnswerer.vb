@@ -10,6 +10,7 @@ Friend Class DialogAnswerer
     Private ReadOnly showing As New List(Of Form)
     Private ReadOnly answer As Action(Of Form)
     Private ReadOnly tmr As New Timer With {.Interval = 100}
+    Private failure As Exception
 
     ''' <summary>
     ''' With no answer given, each dialog is accepted, as its default button does.
@@ -27,10 +28,22 @@ Friend Class DialogAnswerer
                 AddHandler f.VisibleChanged, AddressOf Hidden
                 Answered.Add(f)
                 ' Answered from the message queue, so a dialog that the answer opens gets a tick too.
-                f.BeginInvoke(answer, f)
+                f.BeginInvoke(New Action(Of Form)(AddressOf Reply), f)
                 Exit For
             End If
         Next
+    End Sub
+
+    ''' <summary>
+    ''' A failed answer closes its dialog, and Dispose fails the test with it.
+    ''' </summary>
+    Private Sub Reply(ByVal f As Form)
+        Try
+            answer(f)
+        Catch ex As Exception
+            failure = ex
+            f.Close()
+        End Try
     End Sub
 
     Private Sub Hidden(ByVal sender As Object, ByVal e As EventArgs)
@@ -43,5 +56,6 @@ Friend Class DialogAnswerer
 
     Public Sub Dispose() Implements IDisposable.Dispose
         tmr.Dispose()
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 End Class

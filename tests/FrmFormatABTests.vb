@@ -3,10 +3,14 @@
 ''' </summary>
 Public Class FrmFormatABTests
 
+    Public Sub New()
+        NewBufferWithDistinctNames()
+    End Sub
+
     ''' <summary>
     ''' A new buffer whose entry i is the normal key Pg7 code i, so every key has its own name.
     ''' </summary>
-    Public Sub New()
+    Friend Shared Sub NewBufferWithDistinctNames()
         FormatABG = New CFormatAB
         For i As Integer = 0 To 255
             FormatABG.ScanCodeTable(i).USBCode0 = CByte(i)
