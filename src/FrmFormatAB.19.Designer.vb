@@ -315,7 +315,7 @@ Partial Public Class FrmFormatAB
         '
         Me.mnuClose.Index = 4
         Me.mnuClose.MergeOrder = 4
-        Me.mnuClose.Shortcut = System.Windows.Forms.Shortcut.CtrlC
+        Me.mnuClose.Shortcut = System.Windows.Forms.Shortcut.None
         Me.mnuClose.Text = "-"
         '
         'mnuExit

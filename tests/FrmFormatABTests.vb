@@ -57,6 +57,18 @@ Public Class FrmFormatABTests
     End Sub
 
     <Fact>
+    Public Sub CtrlCInAHexBoxIsLeftToTheBoxToCopy()
+        Using frm As FrmFormatAB = OpenForm()
+            Dim box As TextBox = frm.hexMfrData5.txtInput
+            box.Focus()
+            ' A key first takes the window's command path, where the menu's shortcuts are; False
+            ' passes it on to the box.
+            Dim args() As Object = {Message.Create(box.Handle, &H100, New IntPtr(Keys.C), IntPtr.Zero), Keys.Control Or Keys.C}
+            Assert.False(CBool(GetType(Control).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, args)))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub MatrixComboOffersEveryKeyAndKeepsTheChosenOne()
         Using frm As FrmFormatAB = OpenForm()
             frm.tabFAB.SelectedIndex = 2
