@@ -51,6 +51,8 @@ Public Class UCFABMacroKey
                             lblUSBCode.Text = "Pg1"
                         Case 128
                             lblUSBCode.Text = "PgC"
+                        Case Else
+                            lblUSBCode.Text = "Pg?"
                     End Select
                     ' Hex does not pad, so USBCode1 = &H41 and USBCode0 = &H5 give "Pg1 - 15".
                     lblUSBCode.Text &= " - " & Hex(sEntry.USBCode1 And &H3F) & Hex(sEntry.USBCode0)

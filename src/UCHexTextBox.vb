@@ -10,7 +10,7 @@ Public Class UCHexTextBox
         Set(ByVal lNewValue As Long)
             txtInput.Text = ValueToHex(lNewValue)
             ' Re-parsing the shown text keeps lValue equal to what is displayed.
-            lValue = CInt("&H" + txtInput.Text)
+            lValue = CLng("&H" + txtInput.Text)
         End Set
     End Property
 
@@ -22,7 +22,7 @@ Public Class UCHexTextBox
             If txtInput.TextLength = 0 Then
                 lValue = 0
             Else
-                lValue = CInt("&H" + txtInput.Text)
+                lValue = CLng("&H" + txtInput.Text)
             End If
         Catch ex As Exception
             ' Text that does not parse puts back the last valid value, keeping the caret where it
