@@ -1,4 +1,0 @@
-Partial Public Class FrmFormatAB
-	Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,6 +1,0 @@
-Option Explicit On
-
-Partial Public Class FrmFormatAB
-    Inherits System.Windows.Forms.Form
-
-End Class
