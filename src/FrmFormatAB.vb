@@ -2,8 +2,17 @@ Partial Public Class FrmFormatAB
     Inherits System.Windows.Forms.Form
 
 #Region "Properties"
-
-
+    Private FileName As String = ""
+    Private ViewMode As String = "Advanced"
+    Private IsInInit As Boolean = True
+    Private BasicPages_IsLoaded As Boolean = False
+    Private SFuncPage_IsLoaded As Boolean = False
+    Private Matrix0Page_IsLoaded As Boolean = False
+    Private Matrix1Page_IsLoaded As Boolean = False
+    Private Matrix2Page_IsLoaded As Boolean = False
+    Private Matrix3Page_IsLoaded As Boolean = False
+    Private MacroKeysPage_IsLoaded As Boolean = False
+    Private FuncKeysPage_IsLoaded As Boolean = False
 #End Region
 
     Private Sub FrmFormatAB_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -153,436 +162,306 @@ Partial Public Class FrmFormatAB
     End Sub
 
     ''' <summary>
-    ''' These controls are declared WithEvents. Assigning a different instance to such a field moves
-    ''' any Handles-clause handlers from the old control to the new one, and assigning Nothing
-    ''' detaches them.
+    ''' Copies the header and function-control boxes into FormatABG. Matrix and macro-key pages are
+    ''' not read here, so their contents in the buffer are left as they are.
     ''' </summary>
-    Friend WithEvents hexReserved05 As UCHexTextBox
-    Friend WithEvents hexReserved06 As UCHexTextBox
-    ''' <summary>
-    ''' Twenty separate fields numbered 0 to 19, with no zero padding. A name built from an index
-    ''' uses the plain number, so index 7 gives "hexMfrData7".
-    ''' </summary>
-    Friend WithEvents hexMfrData9 As UCHexTextBox
-    Friend WithEvents hexMfrData8 As UCHexTextBox
-    Friend WithEvents hexMfrData7 As UCHexTextBox
-    Friend WithEvents hexMfrData6 As UCHexTextBox
-    Friend WithEvents hexMfrData5 As UCHexTextBox
-    Friend WithEvents hexMfrData4 As UCHexTextBox
-    Friend WithEvents hexMfrData3 As UCHexTextBox
-    Friend WithEvents hexMfrData2 As UCHexTextBox
-    Friend WithEvents hexMfrData1 As UCHexTextBox
-    Friend WithEvents hexMfrData0 As UCHexTextBox
-    Friend WithEvents hexReserved17 As UCHexTextBox
-    Friend WithEvents hexReserved16 As UCHexTextBox
-    Friend WithEvents hexReserved15 As UCHexTextBox
-    Friend WithEvents hexReserved14 As UCHexTextBox
-    Friend WithEvents hexReserved13 As UCHexTextBox
-    Friend WithEvents hexReserved12 As UCHexTextBox
-    Friend WithEvents hexReserved11 As UCHexTextBox
-    Friend WithEvents hexReserved10 As UCHexTextBox
-    Friend WithEvents Label197 As System.Windows.Forms.Label
-    Friend WithEvents Label198 As System.Windows.Forms.Label
-    Friend WithEvents hexMfrData19 As UCHexTextBox
-    Friend WithEvents hexMfrData18 As UCHexTextBox
-    Friend WithEvents hexMfrData17 As UCHexTextBox
-    Friend WithEvents hexMfrData16 As UCHexTextBox
-    Friend WithEvents hexMfrData15 As UCHexTextBox
-    Friend WithEvents hexMfrData14 As UCHexTextBox
-    Friend WithEvents hexMfrData13 As UCHexTextBox
-    Friend WithEvents hexMfrData12 As UCHexTextBox
-    Friend WithEvents hexMfrData11 As UCHexTextBox
-    Friend WithEvents hexMfrData10 As UCHexTextBox
-    ''' <summary>
-    ''' The matching down-time field, hexDebounceDownTime, is declared further down. When renaming
-    ''' or retyping one of the two, keep the other in step.
-    ''' </summary>
-    Friend WithEvents hexDebounceUpTime As UCHexTextBox
-    Friend WithEvents Label199 As System.Windows.Forms.Label
-    Friend WithEvents Label201 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' The special-function tab page. Its controls are the GPO, SCO, PWM and SFunc fields declared
-    ''' around it.
-    ''' </summary>
-    Friend WithEvents tpgSFunc As System.Windows.Forms.TabPage
-    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
-    Friend WithEvents hexSCOStateNum As UCHexTextBox
-    Friend WithEvents Label222 As System.Windows.Forms.Label
-    Friend WithEvents Label223 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Two GPO configuration fields, suffixed 0 and 1, plus a separate power-on state field
-    ''' declared just after them.
-    ''' </summary>
-    Friend WithEvents hexGPOConfig1 As UCHexTextBox
-    Friend WithEvents Label220 As System.Windows.Forms.Label
-    Friend WithEvents Label221 As System.Windows.Forms.Label
-    Friend WithEvents hexGPOConfig0 As UCHexTextBox
-    Friend WithEvents Label214 As System.Windows.Forms.Label
-    Friend WithEvents Label216 As System.Windows.Forms.Label
-    Friend WithEvents hexGPOPowerOnState As UCHexTextBox
-    Friend WithEvents Label218 As System.Windows.Forms.Label
-    Friend WithEvents Label219 As System.Windows.Forms.Label
-    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
-    Friend WithEvents Label213 As System.Windows.Forms.Label
-    Friend WithEvents Label217 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' These four hex boxes have only designer default names. Anything that finds them by name
-    ''' depends on these exact names, so renaming one means updating every reference.
-    ''' </summary>
-    Friend WithEvents UcHexTextBox31 As UCHexTextBox
-    Friend WithEvents Label204 As System.Windows.Forms.Label
-    Friend WithEvents Label205 As System.Windows.Forms.Label
-    Friend WithEvents UcHexTextBox32 As UCHexTextBox
-    Friend WithEvents UcHexTextBox33 As UCHexTextBox
-    Friend WithEvents UcHexTextBox34 As UCHexTextBox
-    Friend WithEvents Label206 As System.Windows.Forms.Label
-    Friend WithEvents Label207 As System.Windows.Forms.Label
-    Friend WithEvents Label210 As System.Windows.Forms.Label
-    Friend WithEvents Label211 As System.Windows.Forms.Label
-    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
-    Friend WithEvents Label232 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' The PWM power-on level, level count, period and auto-off time are separate single fields.
-    ''' Only the level table below is numbered.
-    ''' </summary>
-    Friend WithEvents hexPWMPowerOnLevel As UCHexTextBox
-    Friend WithEvents Label236 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Sixteen level-table fields use two-digit names from 00 to 15. A name built from an index
-    ''' must be zero-padded, for example "hexPWMLevelTable" &amp; i.ToString("00"), which turns 9
-    ''' into "hexPWMLevelTable09". Without the padding the name does not match.
-    ''' </summary>
-    Friend WithEvents hexPWMLevelTable15 As UCHexTextBox
-    Friend WithEvents hexPWMLevelTable14 As UCHexTextBox
-    Friend WithEvents hexPWMLevelTable13 As UCHexTextBox
-    Friend WithEvents hexPWMLevelTable12 As UCHexTextBox
-    Friend WithEvents hexPWMLevelTable11 As UCHexTextBox
-    Friend WithEvents hexPWMLevelTable10 As UCHexTextBox
-    Friend WithEvents hexPWMLevelTable09 As UCHexTextBox
-    Friend WithEvents hexPWMLevelTable08 As UCHexTextBox
-    Friend WithEvents hexPWMLevelTable07 As UCHexTextBox
-    Friend WithEvents hexPWMLevelTable06 As UCHexTextBox
-    Friend WithEvents hexPWMLevelTable05 As UCHexTextBox
-    Friend WithEvents hexPWMLevelTable04 As UCHexTextBox
-    Friend WithEvents hexPWMLevelTable03 As UCHexTextBox
-    Friend WithEvents hexPWMLevelTable02 As UCHexTextBox
-    Friend WithEvents hexPWMLevelTable01 As UCHexTextBox
-    Friend WithEvents hexPWMLevelTable00 As UCHexTextBox
-    Friend WithEvents Label237 As System.Windows.Forms.Label
+    Private Sub SaveGuiToBuf()
+        ' Validate raises validation for the control that has focus. A value typed but not yet
+        ' left is then handled before the reads below.
+        Me.Validate()
+        hexFormatID.Value = FormatABG.Header.FormatID
+        ' Box names encode array and index: hexReservedXY goes to ReservedX(Y). For example,
+        ' hexReserved16 goes to Reserved1(6), and hexReserved21 goes to Reserved2(1). Keep this
+        ' pairing when adding or renaming boxes.
+        FormatABG.Header.Reserved0(0) = hexReserved00.Value
+        FormatABG.Header.Reserved0(1) = hexReserved01.Value
+        FormatABG.Header.Reserved0(2) = hexReserved02.Value
+        FormatABG.Header.Reserved0(3) = hexReserved03.Value
+        FormatABG.Header.Reserved0(4) = hexReserved04.Value
+        FormatABG.Header.Reserved0(5) = hexReserved05.Value
+        FormatABG.Header.Reserved0(6) = hexReserved06.Value
+
+        ' MfrData takes twenty entries, 0 to 19, one box per index with the same number in its
+        ' name.
+        FormatABG.Header.MfrData(0) = hexMfrData0.Value
+        FormatABG.Header.MfrData(1) = hexMfrData1.Value
+        FormatABG.Header.MfrData(2) = hexMfrData2.Value
+        FormatABG.Header.MfrData(3) = hexMfrData3.Value
+        FormatABG.Header.MfrData(4) = hexMfrData4.Value
+        FormatABG.Header.MfrData(5) = hexMfrData5.Value
+        FormatABG.Header.MfrData(6) = hexMfrData6.Value
+        FormatABG.Header.MfrData(7) = hexMfrData7.Value
+        FormatABG.Header.MfrData(8) = hexMfrData8.Value
+        FormatABG.Header.MfrData(9) = hexMfrData9.Value
+        FormatABG.Header.MfrData(10) = hexMfrData10.Value
+        FormatABG.Header.MfrData(11) = hexMfrData11.Value
+        FormatABG.Header.MfrData(12) = hexMfrData12.Value
+        FormatABG.Header.MfrData(13) = hexMfrData13.Value
+        FormatABG.Header.MfrData(14) = hexMfrData14.Value
+        FormatABG.Header.MfrData(15) = hexMfrData15.Value
+        FormatABG.Header.MfrData(16) = hexMfrData16.Value
+        FormatABG.Header.MfrData(17) = hexMfrData17.Value
+        FormatABG.Header.MfrData(18) = hexMfrData18.Value
+        FormatABG.Header.MfrData(19) = hexMfrData19.Value
+
+        FormatABG.Header.Reserved1(0) = hexReserved10.Value
+        FormatABG.Header.Reserved1(1) = hexReserved11.Value
+        FormatABG.Header.Reserved1(2) = hexReserved12.Value
+        FormatABG.Header.Reserved1(3) = hexReserved13.Value
+        FormatABG.Header.Reserved1(4) = hexReserved14.Value
+        FormatABG.Header.Reserved1(5) = hexReserved15.Value
+        FormatABG.Header.Reserved1(6) = hexReserved16.Value
+        FormatABG.Header.Reserved1(7) = hexReserved17.Value
+
+        ' Both debounce values are taken as the box holds them; no range check is made here.
+        FormatABG.Header.DebounceDownTime = hexDebounceDownTime.Value
+        FormatABG.Header.DebounceUpTime = hexDebounceUpTime.Value
+
+        FormatABG.Header.Reserved2(0) = hexReserved20.Value
+        FormatABG.Header.Reserved2(1) = hexReserved21.Value
+
+
+        ' The list position itself is stored as the mode value. Items in cboLFnMode and cboRFnMode
+        ' must stay in mode-code order. With no selection SelectedIndex is -1, and that is what
+        ' gets stored.
+        FormatABG.SFuncControl.LFnMode = cboLFnMode.SelectedIndex
+        FormatABG.SFuncControl.RFnMode = cboRFnMode.SelectedIndex
+
+        FormatABG.SFuncControl.GPOPowerOnState = hexGPOPowerOnState.Value
+        FormatABG.SFuncControl.GPOConfig0 = hexGPOConfig0.Value
+        FormatABG.SFuncControl.GPOConfig1 = hexGPOConfig1.Value
+        FormatABG.SFuncControl.SCOStateNum = hexSCOStateNum.Value
+
+        FormatABG.SFuncControl.SCOPowerOnState = hexSCOPowerOnState.Value
+
+        ' SCOStateTable takes sixteen entries, 0 to 15, matched by the two digits in each box
+        ' name.
+        FormatABG.SFuncControl.SCOStateTable(0) = hexSCOStateTable00.Value
+        FormatABG.SFuncControl.SCOStateTable(1) = hexSCOStateTable01.Value
+        FormatABG.SFuncControl.SCOStateTable(2) = hexSCOStateTable02.Value
+        FormatABG.SFuncControl.SCOStateTable(3) = hexSCOStateTable03.Value
+        FormatABG.SFuncControl.SCOStateTable(4) = hexSCOStateTable04.Value
+        FormatABG.SFuncControl.SCOStateTable(5) = hexSCOStateTable05.Value
+        FormatABG.SFuncControl.SCOStateTable(6) = hexSCOStateTable06.Value
+        FormatABG.SFuncControl.SCOStateTable(7) = hexSCOStateTable07.Value
+        FormatABG.SFuncControl.SCOStateTable(8) = hexSCOStateTable08.Value
+        FormatABG.SFuncControl.SCOStateTable(9) = hexSCOStateTable09.Value
+        FormatABG.SFuncControl.SCOStateTable(10) = hexSCOStateTable10.Value
+        FormatABG.SFuncControl.SCOStateTable(11) = hexSCOStateTable11.Value
+        FormatABG.SFuncControl.SCOStateTable(12) = hexSCOStateTable12.Value
+        FormatABG.SFuncControl.SCOStateTable(13) = hexSCOStateTable13.Value
+        FormatABG.SFuncControl.SCOStateTable(14) = hexSCOStateTable14.Value
+        FormatABG.SFuncControl.SCOStateTable(15) = hexSCOStateTable15.Value
+
+        FormatABG.SFuncControl.SCOGPOMask = hexSCOGPOMask.Value
+
+        FormatABG.SFuncControl.PWMPeriod = hexPWMPeriod.Value
+        FormatABG.SFuncControl.PWMLevelNum = hexPWMLevelNum.Value
+
+        ' Bit 7 of PWMPowerOnLevel is owned by the checkbox, whatever the box holds. If the box
+        ' holds &H05, checked gives &H85 and unchecked gives &H05. If the box holds &H85,
+        ' unchecked still gives &H05.
+        If chkPWMAutoKeyOn.Checked Then
+            FormatABG.SFuncControl.PWMPowerOnLevel = (hexPWMPowerOnLevel.Value Or &H80)
+        Else
+            FormatABG.SFuncControl.PWMPowerOnLevel = (hexPWMPowerOnLevel.Value And &H7F)
+        End If
+        ' PWMLevelTable takes sixteen entries, 0 to 15. PWMLevelNum above is stored separately and
+        ' is not compared with this table.
+        FormatABG.SFuncControl.PWMLevelTable(0) = hexPWMLevelTable00.Value
+        FormatABG.SFuncControl.PWMLevelTable(1) = hexPWMLevelTable01.Value
+        FormatABG.SFuncControl.PWMLevelTable(2) = hexPWMLevelTable02.Value
+        FormatABG.SFuncControl.PWMLevelTable(3) = hexPWMLevelTable03.Value
+        FormatABG.SFuncControl.PWMLevelTable(4) = hexPWMLevelTable04.Value
+        FormatABG.SFuncControl.PWMLevelTable(5) = hexPWMLevelTable05.Value
+        FormatABG.SFuncControl.PWMLevelTable(6) = hexPWMLevelTable06.Value
+        FormatABG.SFuncControl.PWMLevelTable(7) = hexPWMLevelTable07.Value
+        FormatABG.SFuncControl.PWMLevelTable(8) = hexPWMLevelTable08.Value
+        FormatABG.SFuncControl.PWMLevelTable(9) = hexPWMLevelTable09.Value
+        FormatABG.SFuncControl.PWMLevelTable(10) = hexPWMLevelTable10.Value
+        FormatABG.SFuncControl.PWMLevelTable(11) = hexPWMLevelTable11.Value
+        FormatABG.SFuncControl.PWMLevelTable(12) = hexPWMLevelTable12.Value
+        FormatABG.SFuncControl.PWMLevelTable(13) = hexPWMLevelTable13.Value
+        FormatABG.SFuncControl.PWMLevelTable(14) = hexPWMLevelTable14.Value
+        FormatABG.SFuncControl.PWMLevelTable(15) = hexPWMLevelTable15.Value
+
+        FormatABG.SFuncControl.PWMAutoOffTime = hexPWMAutoOffTime.Value
+        FormatABG.SFuncControl.LEDInverted = hexLEDInverted.Value
+        ' hexSFuncReserved0Y go to Reserved0(Y), and hexSFuncReserved1Y go to Reserved1(Y).
+        ' Reserved0 is filled in two places and Reserved1 in six.
+        FormatABG.SFuncControl.Reserved0(0) = hexSFuncReserved00.Value
+        FormatABG.SFuncControl.Reserved0(1) = hexSFuncReserved01.Value
+        FormatABG.SFuncControl.SuspendControl = hexSuspendControl.Value
+        FormatABG.SFuncControl.EmergencyLEDAutoOffTime = hexEmergencyLEDAutoOffTime.Value
+        FormatABG.SFuncControl.Reserved1(0) = hexSFuncReserved10.Value
+        FormatABG.SFuncControl.Reserved1(1) = hexSFuncReserved11.Value
+        FormatABG.SFuncControl.Reserved1(2) = hexSFuncReserved12.Value
+        FormatABG.SFuncControl.Reserved1(3) = hexSFuncReserved13.Value
+        FormatABG.SFuncControl.Reserved1(4) = hexSFuncReserved14.Value
+        FormatABG.SFuncControl.Reserved1(5) = hexSFuncReserved15.Value
+
+    End Sub
 
     ''' <summary>
-    ''' Private and not WithEvents, so no Handles clause in this class can target it, and nothing
-    ''' outside the class can reach it.
+    ''' Loads the page for the newly selected tab. While IsInInit is set, nothing happens, so tab
+    ''' changes made during setup do not trigger loads.
     ''' </summary>
-    Private components As System.ComponentModel.IContainer
+    Private Sub tabFAB_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabFAB.SelectedIndexChanged
+        If Not IsInInit Then
+            ' After a key change, key names are rebuilt and every page is marked unloaded. Each
+            ' page is then loaded again when shown, not just the current one.
+            If FormatABG.IsSKKeyModified Then
+                FormatABG.GenerateSKKeyName()
+                MarkPagesUnloaded()
+            End If
 
-    Friend WithEvents UcfabMatrix1Key95 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key96 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key97 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key98 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key99 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key100 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key101 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key102 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key103 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key104 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key105 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key106 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key107 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key108 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key109 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key110 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key111 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key112 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key113 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key114 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key115 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key116 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key117 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key118 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key119 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key120 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key121 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key122 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key123 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key124 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key125 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key126 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key127 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key128 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key129 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key130 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key131 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key132 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key133 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key134 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key135 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key136 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key137 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key138 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key139 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key140 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key141 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key142 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key143 As UCFABMatrix1Key
-    Friend WithEvents UcfabMatrix1Key144 As UCFABMatrix1Key
-    Friend WithEvents Label144 As System.Windows.Forms.Label
-    Friend WithEvents Label145 As System.Windows.Forms.Label
-    Friend WithEvents Label146 As System.Windows.Forms.Label
-    Friend WithEvents Label147 As System.Windows.Forms.Label
-    Friend WithEvents Label148 As System.Windows.Forms.Label
-    Friend WithEvents Label149 As System.Windows.Forms.Label
-    Friend WithEvents Label150 As System.Windows.Forms.Label
-    Friend WithEvents Label151 As System.Windows.Forms.Label
-    Friend WithEvents Label152 As System.Windows.Forms.Label
-    Friend WithEvents Label153 As System.Windows.Forms.Label
-    Friend WithEvents Label154 As System.Windows.Forms.Label
-    Friend WithEvents Label155 As System.Windows.Forms.Label
-    Friend WithEvents Label156 As System.Windows.Forms.Label
-    Friend WithEvents Label157 As System.Windows.Forms.Label
-    Friend WithEvents Label158 As System.Windows.Forms.Label
-    Friend WithEvents Label159 As System.Windows.Forms.Label
-    Friend WithEvents Label160 As System.Windows.Forms.Label
-    Friend WithEvents Label161 As System.Windows.Forms.Label
-    Friend WithEvents Label162 As System.Windows.Forms.Label
-    Friend WithEvents Label163 As System.Windows.Forms.Label
-    Friend WithEvents Label164 As System.Windows.Forms.Label
-    Friend WithEvents Label165 As System.Windows.Forms.Label
-    Friend WithEvents Label166 As System.Windows.Forms.Label
-    Friend WithEvents Label167 As System.Windows.Forms.Label
-    Friend WithEvents Label168 As System.Windows.Forms.Label
-    Friend WithEvents Label169 As System.Windows.Forms.Label
+            ' Tab positions are tied to page names here: 0 and 1 both load Basic, and 6 to 11 (the
+            ' six MacroFuncKey tabs) all load MacroKeys. Reordering or adding tabs needs this table
+            ' changed to match.
+            Select Case tabFAB.SelectedIndex()
+                Case 0
+                    LoadData("Basic")
+                Case 1
+                    LoadData("Basic")
+                Case 2
+                    LoadData("Matrix0")
+                Case 3
+                    LoadData("Matrix1")
+                Case 4
+                    LoadData("Matrix2")
+                Case 5
+                    LoadData("Matrix3")
+                Case 6
+                    LoadData("MacroKeys")
+                Case 7 To 11
+                    LoadData("MacroKeys")
+            End Select
+        End If
+    End Sub
+
+
     ''' <summary>
-    ''' Matrix 2 key fields 1 to 144, declared in numeric order.
+    ''' Owner ties the dialog to this form. Dispose is called because a form shown with ShowDialog
+    ''' is not disposed when it closes.
     ''' </summary>
-    Friend WithEvents UcfabMatrix2Key1 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key2 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key3 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key4 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key5 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key6 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key7 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key8 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key9 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key10 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key11 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key12 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key13 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key14 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key15 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key16 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key17 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key18 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key19 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key20 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key21 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key22 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key23 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key24 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key25 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key26 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key27 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key28 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key29 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key30 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key31 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key32 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key33 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key34 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key35 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key36 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key37 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key38 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key39 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key40 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key41 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key42 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key43 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key44 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key45 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key46 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key47 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key48 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key49 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key50 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key51 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key52 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key53 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key54 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key55 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key56 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key57 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key58 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key59 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key60 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key61 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key62 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key63 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key64 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key65 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key66 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key67 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key68 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key69 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key70 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key71 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key72 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key73 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key74 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key75 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key76 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key77 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix2Key78 As UCFABMatrix2Key
-    Friend WithEvents UcfabMatrix3Key3 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key4 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key5 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key6 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key7 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key8 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key9 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key10 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key11 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key12 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key13 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key14 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key15 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key16 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key17 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key18 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key19 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key20 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key21 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key22 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key23 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key24 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key25 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key26 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key27 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key28 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key29 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key30 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key31 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key32 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key33 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key34 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key35 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key36 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key37 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key38 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key39 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key40 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key41 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key42 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key43 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key44 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key45 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key46 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key47 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key48 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key49 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key50 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key51 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key52 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key53 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key54 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key55 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key56 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key57 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key58 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key59 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key60 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key61 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key62 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key63 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key64 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key65 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key66 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key67 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key68 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key69 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key70 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key71 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key72 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key73 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key74 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key75 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key76 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key77 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key78 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key79 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key80 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key81 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key82 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key83 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key84 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key85 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key86 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key87 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key88 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key89 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key90 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key91 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key92 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key93 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key94 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key95 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key96 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key97 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key98 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key99 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key100 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key101 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key102 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key103 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key104 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key105 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key106 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key107 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key108 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key109 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key110 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key111 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key112 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key113 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key114 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key115 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key116 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key117 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key118 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key119 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key120 As UCFABMatrix3Key
-    Friend WithEvents Label178 As System.Windows.Forms.Label
-    Friend WithEvents Label179 As System.Windows.Forms.Label
-    Friend WithEvents Label180 As System.Windows.Forms.Label
-    Friend WithEvents Label181 As System.Windows.Forms.Label
-    Friend WithEvents Label182 As System.Windows.Forms.Label
-    Friend WithEvents Label183 As System.Windows.Forms.Label
-    Friend WithEvents Label184 As System.Windows.Forms.Label
-    Friend WithEvents Label185 As System.Windows.Forms.Label
-    Friend WithEvents Label186 As System.Windows.Forms.Label
-    Friend WithEvents Label187 As System.Windows.Forms.Label
-    Friend WithEvents Label188 As System.Windows.Forms.Label
-    Friend WithEvents Label189 As System.Windows.Forms.Label
-    Friend WithEvents Label190 As System.Windows.Forms.Label
-    Friend WithEvents Label191 As System.Windows.Forms.Label
-    Friend WithEvents Label192 As System.Windows.Forms.Label
-    Friend WithEvents Label193 As System.Windows.Forms.Label
-    Friend WithEvents Label194 As System.Windows.Forms.Label
-    Friend WithEvents Label195 As System.Windows.Forms.Label
-    Friend WithEvents UcfabMatrix3Key121 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key122 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key123 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key124 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key125 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key126 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key127 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key128 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key129 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key130 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key131 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key132 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key133 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key134 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key135 As UCFABMatrix3Key
-    Friend WithEvents UcfabMatrix3Key136 As UCFABMatrix3Key
+    Private Sub mnuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAbout.Click
+        Dim frm As New FrmAbout()
+        frm.Owner = Me
+        frm.ShowDialog()
+        frm.Dispose()
+    End Sub
+
+    Private Sub tpgHeader_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tpgHeader.Click
+
+    End Sub
+
+    Private Sub hexReserved1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hexReserved01.Load
+
+    End Sub
+
+    Private Sub UcfabMacroKey7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UcfabMacroKey7.Load
+
+    End Sub
+
+    Private Sub FrmFormatAB_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Validated
+
+    End Sub
+
+    Private Sub FrmFormatAB_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
+
+    End Sub
+
+    ''' <summary>
+    ''' The order is flag reset, then buffer change, then reload. The page is shown again from the
+    ''' cleared buffer.
+    ''' </summary>
+    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearMatrix0.Click
+        Matrix0Page_IsLoaded = False
+        FormatABG.ClearMatrix0()
+        LoadData("Matrix0")
+    End Sub
+
+
+    ''' <summary>
+    ''' Only the destination page is reset. Matrix0 is only read by the copy, so its page stays as
+    ''' loaded.
+    ''' </summary>
+    Private Sub btnCopyToMatrix1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopyToMatrix1.Click
+        Matrix1Page_IsLoaded = False
+        FormatABG.CopyMatrix0To1()
+        LoadData("Matrix1")
+    End Sub
+
+    ''' <summary>
+    ''' Same steps as the Matrix1 copy, with Matrix2 as the destination.
+    ''' </summary>
+    Private Sub btnCopyToMatrix2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopyToMatrix2.Click
+        Matrix2Page_IsLoaded = False
+        FormatABG.CopyMatrix0To2()
+        LoadData("Matrix2")
+    End Sub
+
+    ''' <summary>
+    ''' Same steps as the Matrix1 copy, with Matrix3 as the destination.
+    ''' </summary>
+    Private Sub btnCopyToMatrix3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopyToMatrix3.Click
+        Matrix3Page_IsLoaded = False
+        FormatABG.CopyMatrix0To3()
+        LoadData("Matrix3")
+    End Sub
+
+    ''' <summary>
+    ''' Same order as the Matrix0 clear: flag, buffer, reload.
+    ''' </summary>
+    Private Sub btnClearMatrix1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearMatrix1.Click
+        Matrix1Page_IsLoaded = False
+        FormatABG.ClearMatrix1()
+        LoadData("Matrix1")
+    End Sub
+
+    Private Sub btnClearMatrix2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearMatrix2.Click
+        Matrix2Page_IsLoaded = False
+        FormatABG.ClearMatrix2()
+        LoadData("Matrix2")
+    End Sub
+
+    Private Sub btnClearMatrix3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearMatrix3.Click
+        Matrix3Page_IsLoaded = False
+        FormatABG.ClearMatrix3()
+        LoadData("Matrix3")
+    End Sub
+
+    Private Sub UcfabMatrix2Key150_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles UcfabMatrix2Key150.Load
+
+    End Sub
+
+
+    Private Sub UcfabMacroKey65_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles UcfabMacroKey65.Load
+
+    End Sub
+
+    Private Sub UcsKeyNameLabel5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub UcfabMacroKey88_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles UcfabMacroKey88.Load
+
+    End Sub
+
+    Private Sub UcfabMacroKey113_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles UcfabMacroKey113.Load
+
+    End Sub
+
+    Private Sub UcfabMacroKey137_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles UcfabMacroKey137.Load
+
+    End Sub
+
+    ''' <summary>
+    ''' The source here is Matrix2, not Matrix0. Only the Matrix3 page is reset and reloaded.
+    ''' </summary>
+    Private Sub btnCopyMatrix2To3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopyMatrix2To3.Click
+        Matrix3Page_IsLoaded = False
+        FormatABG.CopyMatrix2To3()
+        LoadData("Matrix3")
+    End Sub
 End Class
