@@ -94,7 +94,7 @@ Public Class FrmEditMacroFunc
 
     Private Sub FrmEditMacroFunc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Integer
-        Dim var As Integer
+        Dim j As Integer
         Dim page As Integer
 
         ' All three panels share one position, and only the one for the checked kind is visible.
@@ -143,19 +143,19 @@ Public Class FrmEditMacroFunc
         cboFunc1.BeginUpdate()
         cboFunc2.BeginUpdate()
         cboFunc3.BeginUpdate()
-        For var = 0 To Common.FormatABG.SKFuncName.Length - 1
-            If Not Common.FormatABG.SKFuncName(var) Is Nothing Then
-                cboFunc0.Items.Add(Common.FormatABG.SKFuncName(var))
-                cboFunc1.Items.Add(Common.FormatABG.SKFuncName(var))
-                cboFunc2.Items.Add(Common.FormatABG.SKFuncName(var))
-                cboFunc3.Items.Add(Common.FormatABG.SKFuncName(var))
+        For j = 0 To Common.FormatABG.SKFuncName.Length - 1
+            If Not Common.FormatABG.SKFuncName(j) Is Nothing Then
+                cboFunc0.Items.Add(Common.FormatABG.SKFuncName(j))
+                cboFunc1.Items.Add(Common.FormatABG.SKFuncName(j))
+                cboFunc2.Items.Add(Common.FormatABG.SKFuncName(j))
+                cboFunc3.Items.Add(Common.FormatABG.SKFuncName(j))
             Else
-                cboFunc0.Items.Add("null" & Hex(var))
-                cboFunc1.Items.Add("null" & Hex(var))
-                cboFunc2.Items.Add("null" & Hex(var))
-                cboFunc3.Items.Add("null" & Hex(var))
+                cboFunc0.Items.Add("null" & Hex(j))
+                cboFunc1.Items.Add("null" & Hex(j))
+                cboFunc2.Items.Add("null" & Hex(j))
+                cboFunc3.Items.Add("null" & Hex(j))
             End If
-        Next var
+        Next j
         cboFunc0.SelectedIndex = 0
         cboFunc1.SelectedIndex = 0
         cboFunc2.SelectedIndex = 0

@@ -355,7 +355,7 @@ Partial Public Class FrmFormatAB
 
     End Sub
 
-    Private Sub hexReserved1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hexReserved01.Load
+    Private Sub hexReserved01_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hexReserved01.Load
 
     End Sub
 
@@ -375,7 +375,7 @@ Partial Public Class FrmFormatAB
     ''' The order is flag reset, then buffer change, then reload. The page is shown again from the
     ''' cleared buffer.
     ''' </summary>
-    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearMatrix0.Click
+    Private Sub btnClearMatrix0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearMatrix0.Click
         Matrix0Page_IsLoaded = False
         FormatABG.ClearMatrix0()
         LoadData("Matrix0")
